@@ -10,16 +10,22 @@ Imports Xunit
 Public Class ArabicMsgBoxTests
     ''' <summary>
     ''' Runs show; once the dialog is up, hands it to look, then clicks the visible button captioned
-    ''' caption (or closes the dialog when there is none) and returns what show returned.
+    ''' caption (or closes the dialog when there is none, or when the click gave no answer) and
+    ''' returns what show returned.
     ''' </summary>
     Private Shared Function Answer(show As Func(Of DialogResult), caption As String, Optional look As Action(Of Form) = Nothing) As DialogResult
         Dim failure As Exception = Nothing
+        Dim clicked = False
         Dim tick As New Timer With {.Interval = 50}
         AddHandler tick.Tick,
             Sub()
                 Dim shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible)
                 If shown Is Nothing Then Return
-                tick.Stop()
+                If clicked Then
+                    shown.Close()
+                    Return
+                End If
+                clicked = True
                 Try
                     If look IsNot Nothing Then look(shown)
                 Catch ex As Exception
@@ -104,5 +110,25 @@ Public Class ArabicMsgBoxTests
                End Sub)
         Assert.True(formWidth > panelWidth + 36)
         Assert.True(textRight <= clientWidth)
+    End Sub
+
+    <Fact>
+    Public Sub EachButtonShowsAndReturnsItsOwnAnswer()
+        Dim sets As New Dictionary(Of ArbicMsgBoxButtons, String()) From {
+            {ArbicMsgBoxButtons.AbortRetryIgnore, {"Abort", "Ignore", "Retry"}},
+            {ArbicMsgBoxButtons.OkCancel, {"Cancel", "Ok"}},
+            {ArbicMsgBoxButtons.OkOnly, {"Ok"}},
+            {ArbicMsgBoxButtons.RetryCancel, {"Cancel", "Retry"}},
+            {ArbicMsgBoxButtons.YesNo, {"No", "Yes"}},
+            {ArbicMsgBoxButtons.YesNoCancel, {"Cancel", "No", "Yes"}}}
+        For Each pair In sets
+            For Each caption In pair.Value
+                Dim captions As String() = Nothing
+                Dim result = Answer(Function() ArabicMsgBox.ShowArbicMessage("اختر", ArbicMsgBoxIcon.None, pair.Key), caption,
+                                    Sub(f) captions = Buttons(f).Select(Function(b) b.Text).OrderBy(Function(c) c).ToArray())
+                Assert.Equal(pair.Value, captions)
+                Assert.Equal(CType([Enum].Parse(GetType(DialogResult), caption, True), DialogResult), result)
+            Next
+        Next
     End Sub
 End Class

@@ -75,7 +75,7 @@ Partial Class MessageBoxForm
         Me.Abort1.Name = "Abort1"
         Me.Abort1.Size = New System.Drawing.Size(83, 23)
         Me.Abort1.TabIndex = 0
-        Me.Abort1.Text = "AbortRetryIgnore"
+        Me.Abort1.Text = "Abort"
         Me.Abort1.UseVisualStyleBackColor = True
         '
         'Retry2
@@ -85,7 +85,7 @@ Partial Class MessageBoxForm
         Me.Retry2.Name = "Retry2"
         Me.Retry2.Size = New System.Drawing.Size(83, 23)
         Me.Retry2.TabIndex = 0
-        Me.Retry2.Text = "AbortRetryIgnore"
+        Me.Retry2.Text = "Retry"
         Me.Retry2.UseVisualStyleBackColor = True
         '
         'Ignore1
@@ -95,7 +95,7 @@ Partial Class MessageBoxForm
         Me.Ignore1.Name = "Ignore1"
         Me.Ignore1.Size = New System.Drawing.Size(83, 23)
         Me.Ignore1.TabIndex = 0
-        Me.Ignore1.Text = "AbortRetryIgnore"
+        Me.Ignore1.Text = "Ignore"
         Me.Ignore1.UseVisualStyleBackColor = True
         '
         'OkCansel_P
@@ -122,7 +122,7 @@ Partial Class MessageBoxForm
         Me.Cansel3.Name = "Cansel3"
         Me.Cansel3.Size = New System.Drawing.Size(83, 23)
         Me.Cansel3.TabIndex = 0
-        Me.Cansel3.Text = "OkCansel"
+        Me.Cansel3.Text = "Cancel"
         Me.Cansel3.UseVisualStyleBackColor = True
         '
         'OkCancelOkButton
@@ -157,7 +157,7 @@ Partial Class MessageBoxForm
         Me.OkOnlyOkButton.Name = "Ok2"
         Me.OkOnlyOkButton.Size = New System.Drawing.Size(83, 23)
         Me.OkOnlyOkButton.TabIndex = 0
-        Me.OkOnlyOkButton.Text = "OkOnly"
+        Me.OkOnlyOkButton.Text = "Ok"
         Me.OkOnlyOkButton.UseVisualStyleBackColor = True
         '
         'RetryCancel_P
@@ -184,7 +184,7 @@ Partial Class MessageBoxForm
         Me.Cansel2.Name = "Cansel2"
         Me.Cansel2.Size = New System.Drawing.Size(83, 23)
         Me.Cansel2.TabIndex = 0
-        Me.Cansel2.Text = "RetryCancel"
+        Me.Cansel2.Text = "Cancel"
         Me.Cansel2.UseVisualStyleBackColor = True
         '
         'Retry1
@@ -221,7 +221,7 @@ Partial Class MessageBoxForm
         Me.YesNoNoButton.Name = "No2"
         Me.YesNoNoButton.Size = New System.Drawing.Size(83, 23)
         Me.YesNoNoButton.TabIndex = 0
-        Me.YesNoNoButton.Text = "YesNo"
+        Me.YesNoNoButton.Text = "No"
         Me.YesNoNoButton.UseVisualStyleBackColor = True
         '
         'Yes2
@@ -231,7 +231,7 @@ Partial Class MessageBoxForm
         Me.Yes2.Name = "Yes2"
         Me.Yes2.Size = New System.Drawing.Size(83, 23)
         Me.Yes2.TabIndex = 0
-        Me.Yes2.Text = "YesNo"
+        Me.Yes2.Text = "Yes"
         Me.Yes2.UseVisualStyleBackColor = True
         '
         'YesNoCansel_P
@@ -259,7 +259,7 @@ Partial Class MessageBoxForm
         Me.Yes1.Name = "Yes1"
         Me.Yes1.Size = New System.Drawing.Size(83, 23)
         Me.Yes1.TabIndex = 0
-        Me.Yes1.Text = "YesNoCancel"
+        Me.Yes1.Text = "Yes"
         Me.Yes1.UseVisualStyleBackColor = True
         '
         'YesNoCancelNoButton
@@ -279,7 +279,7 @@ Partial Class MessageBoxForm
         Me.Cansel1.Name = "Cansel1"
         Me.Cansel1.Size = New System.Drawing.Size(83, 23)
         Me.Cansel1.TabIndex = 0
-        Me.Cansel1.Text = "YesNoCancel"
+        Me.Cansel1.Text = "Cancel"
         Me.Cansel1.UseVisualStyleBackColor = True
         '
         'Label1
