@@ -131,4 +131,24 @@ Public Class ArabicMsgBoxTests
             Next
         Next
     End Sub
+
+    <Fact>
+    Public Sub PanelSitsCentredAtTheBottomAfterOtherSizes()
+        Dim shows As (Show As Func(Of DialogResult), Caption As String)() = {
+            (Function() ArabicMsgBox.ShowArbicMessage("سطر" & vbLf & "سطر" & vbLf & "سطر" & vbLf & "سطر", ArbicMsgBoxIcon.Information, ArbicMsgBoxButtons.RetryCancel), "Retry"),
+            (Function() ArabicMsgBox.ShowArbicMessage("short", CType(Nothing, Bitmap), ArbicMsgBoxButtons.OkOnly), "Ok"),
+            (Function() ArabicMsgBox.ShowArbicMessage("سطر" & vbLf & "سطر", ArbicMsgBoxIcon.None, ArbicMsgBoxButtons.YesNo), "Yes"),
+            (Function() ArabicMsgBox.ShowArbicMessage("x", CType(Nothing, Bitmap), ArbicMsgBoxButtons.RetryCancel), "Retry")}
+        For Each entry In shows
+            Dim client As Size
+            Dim panel As Rectangle
+            Answer(entry.Show, entry.Caption,
+                   Sub(f)
+                       client = f.ClientSize
+                       panel = Panels(f).Single().Bounds
+                   End Sub)
+            Assert.Equal(client.Height - 1, panel.Bottom)
+            Assert.InRange(panel.Left - (client.Width - panel.Right), -1, 1)
+        Next
+    End Sub
 End Class

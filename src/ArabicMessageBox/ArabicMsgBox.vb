@@ -85,6 +85,7 @@ Public Class ArabicMsgBox
 
         End If
         frm.Height = frm.Label1.PreferredHeight + 110
+        TableLayoutPanel1.Location = New Drawing.Point((frm.ClientSize.Width - TableLayoutPanel1.Width) \ 2, frm.ClientSize.Height - TableLayoutPanel1.Height - 1)
 
 
         ' Returns the form's DialogResult once it is closed.
@@ -139,6 +140,7 @@ Public Class ArabicMsgBox
 
         End If
         frm.Height = frm.Label1.PreferredHeight + 110
+        TableLayoutPanel1.Location = New Drawing.Point((frm.ClientSize.Width - TableLayoutPanel1.Width) \ 2, frm.ClientSize.Height - TableLayoutPanel1.Height - 1)
 
 
         Return frm.ShowDialog()
