@@ -136,15 +136,19 @@ Public Class ArabicMsgBoxTests
             (Function() ArabicMsgBox.ShowArbicMessage("سطر" & vbLf & "سطر" & vbLf & "سطر" & vbLf & "سطر", ArbicMsgBoxIcon.Information, ArbicMsgBoxButtons.RetryCancel), "Retry"),
             (Function() ArabicMsgBox.ShowArbicMessage("short", CType(Nothing, Bitmap), ArbicMsgBoxButtons.OkOnly), "Ok"),
             (Function() ArabicMsgBox.ShowArbicMessage("سطر" & vbLf & "سطر", ArbicMsgBoxIcon.None, ArbicMsgBoxButtons.YesNo), "Yes"),
-            (Function() ArabicMsgBox.ShowArbicMessage("x", CType(Nothing, Bitmap), ArbicMsgBoxButtons.RetryCancel), "Retry")}
+            (Function() ArabicMsgBox.ShowArbicMessage("x", CType(Nothing, Bitmap), ArbicMsgBoxButtons.RetryCancel), "Retry"),
+            (Function() ArabicMsgBox.ShowArbicMessage("short", ArbicMsgBoxIcon.Question, ArbicMsgBoxButtons.OkOnly), "Ok")}
         For Each entry In shows
             Dim client As Size
             Dim panel As Rectangle
+            Dim formWidth As Integer
             Answer(entry.Show, entry.Caption,
                    Sub(f)
                        client = f.ClientSize
                        panel = Panels(f).Single().Bounds
+                       formWidth = f.Width
                    End Sub)
+            Assert.True(formWidth >= panel.Width + 36)
             Assert.Equal(client.Height - 1, panel.Bottom)
             Assert.InRange(panel.Left - (client.Width - panel.Right), -1, 1)
         Next

@@ -66,7 +66,9 @@ Public Class ArabicMsgBox
 
         ' Font and text must be set before PreferredWidth and PreferredHeight are read, since both
         ' depend on them.
+        Dim oldFont = frm.Label1.Font
         frm.Label1.Font = New Drawing.Font(FontName, FontSize, FontStyle)
+        If oldFont IsNot frm.Font AndAlso oldFont IsNot frm.Label1.Font Then oldFont.Dispose()
         frm.Label1.Text = Text
         frm.Text = Title
         TableLayoutPanel1.Show()
@@ -79,7 +81,7 @@ Public Class ArabicMsgBox
             frm.PictureBox1.Image = ico.ToBitmap()
         End If
 
-        If frm.Label1.PreferredWidth + 96 > TableLayoutPanel1.Width Then
+        If frm.Label1.PreferredWidth + 96 > TableLayoutPanel1.Width + 36 Then
 
             frm.Width = frm.Label1.PreferredWidth + 96
 
@@ -124,7 +126,9 @@ Public Class ArabicMsgBox
         frm.Width = TableLayoutPanel1.Width + 36
 
 
+        Dim oldFont = frm.Label1.Font
         frm.Label1.Font = New Drawing.Font(FontName, FontSize, FontStyle)
+        If oldFont IsNot frm.Font AndAlso oldFont IsNot frm.Label1.Font Then oldFont.Dispose()
 
         frm.Label1.Text = Text
         frm.Text = Title
@@ -134,7 +138,7 @@ Public Class ArabicMsgBox
         frm.PictureBox1.SizeMode = Windows.Forms.PictureBoxSizeMode.StretchImage
 
         frm.PictureBox1.Image = Icon
-        If frm.Label1.PreferredWidth + 96 > TableLayoutPanel1.Width Then
+        If frm.Label1.PreferredWidth + 96 > TableLayoutPanel1.Width + 36 Then
 
             frm.Width = frm.Label1.PreferredWidth + 96
 
