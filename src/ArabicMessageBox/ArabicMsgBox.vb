@@ -24,7 +24,7 @@ Public Class ArabicMsgBox
                                             Optional ByVal FontStyle As Drawing.FontStyle = Drawing.FontStyle.Regular) As DialogResult
         ' These margins match the 96 and 110 added to the form size below, so the form stays
         ' within the screen: on 1920x1080 the label tops out at 1824x970.
-        frm.Label1.MaximumSize = New System.Drawing.Size(WindowHost.Screen.Bounds.Width - 96, WindowHost.Screen.Bounds.Height - 110)
+        frm.Label1.MaximumSize = New System.Drawing.Size(My.Computer.Screen.Bounds.Width - 96, My.Computer.Screen.Bounds.Height - 110)
 
         ' The form is shared between calls, so panels from an earlier call are reset before the
         ' chosen one is shown.
@@ -105,7 +105,7 @@ Public Class ArabicMsgBox
                                             Optional ByVal FontStyle As Drawing.FontStyle = Drawing.FontStyle.Regular) As DialogResult
 
         MessageBoxForm.HideLayoutPanels()
-        frm.Label1.MaximumSize = New System.Drawing.Size(WindowHost.Screen.Bounds.Width - 96, WindowHost.Screen.Bounds.Height - 110)
+        frm.Label1.MaximumSize = New System.Drawing.Size(My.Computer.Screen.Bounds.Width - 96, My.Computer.Screen.Bounds.Height - 110)
 
         Select Case Buttons
             Case ArbicMsgBoxButtons.AbortRetryIgnore
