@@ -1,8 +1,5 @@
 Imports System
 Imports MessageBoxDialogs
-Imports vb = Microsoft.VisualBasic
-Imports vbFRMS = System.Windows.Forms
-Imports vbDRWN = System.Drawing
 Namespace ArabicMessageBox
 Public Class ArabicMsgBox
     Private Shared TableLayoutPanel1 As Windows.Forms.TableLayoutPanel
