@@ -5,7 +5,7 @@ Partial Friend Class MessageBoxForm
 	''' panel carry over between shows.
 	''' </summary>
 	Friend Shared Instance As New MessageBoxForm
-#Region " Button HAndlers "
+#Region " Button Handlers "
 	''' <summary>
 	''' Setting DialogResult closes a form shown with ShowDialog and returns this value.
 	''' </summary>
