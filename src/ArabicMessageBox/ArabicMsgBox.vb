@@ -2,7 +2,7 @@ Imports System
 Imports MessageBoxDialogs
 Namespace ArabicMessageBox
 Public Class ArabicMsgBox
-    Private Shared TableLayoutPanel1 As Windows.Forms.TableLayoutPanel
+    Private Shared ButtonPanel As Windows.Forms.TableLayoutPanel
     Private Shared ico As Drawing.Icon
     ''' <summary>
     ''' Every call reuses this one form, so each call sets text, title, font, icon, size and button
@@ -29,18 +29,18 @@ Public Class ArabicMsgBox
 
         Select Case Buttons
             Case ArbicMsgBoxButtons.AbortRetryIgnore
-                TableLayoutPanel1 = frm.AbortRetryIgnore_p
+                ButtonPanel = frm.AbortRetryIgnore_p
             Case ArbicMsgBoxButtons.OkCancel
-                TableLayoutPanel1 = frm.OkCansel_P
+                ButtonPanel = frm.OkCansel_P
 
             Case ArbicMsgBoxButtons.OkOnly
-                TableLayoutPanel1 = frm.OkOnly_P
+                ButtonPanel = frm.OkOnly_P
             Case ArbicMsgBoxButtons.RetryCancel
-                TableLayoutPanel1 = frm.RetryCancel_P
+                ButtonPanel = frm.RetryCancel_P
             Case ArbicMsgBoxButtons.YesNo
-                TableLayoutPanel1 = frm.YesNo_P
+                ButtonPanel = frm.YesNo_P
             Case ArbicMsgBoxButtons.YesNoCancel
-                TableLayoutPanel1 = frm.YesNoCansel_P
+                ButtonPanel = frm.YesNoCansel_P
         End Select
 
         Select Case Icon
@@ -58,7 +58,7 @@ Public Class ArabicMsgBox
 
         ' The button panel sets the starting width, e.g. panel 200 gives form 236; it only grows
         ' if the text needs more.
-        frm.Width = TableLayoutPanel1.Width + 36
+        frm.Width = ButtonPanel.Width + 36
 
 
         ' Font and text must be set before PreferredWidth and PreferredHeight are read, since both
@@ -68,7 +68,7 @@ Public Class ArabicMsgBox
         If oldFont IsNot frm.Font AndAlso oldFont IsNot frm.Label1.Font Then oldFont.Dispose()
         frm.Label1.Text = Text
         frm.Text = Title
-        TableLayoutPanel1.Show()
+        ButtonPanel.Show()
 
         ' AutoSize sizes the box to the icon bitmap.
         frm.PictureBox1.SizeMode = Windows.Forms.PictureBoxSizeMode.AutoSize
@@ -78,13 +78,13 @@ Public Class ArabicMsgBox
             frm.PictureBox1.Image = ico.ToBitmap()
         End If
 
-        If frm.Label1.PreferredWidth + 96 > TableLayoutPanel1.Width + 36 Then
+        If frm.Label1.PreferredWidth + 96 > ButtonPanel.Width + 36 Then
 
             frm.Width = frm.Label1.PreferredWidth + 96
 
         End If
         frm.Height = frm.Label1.PreferredHeight + 110
-        TableLayoutPanel1.Location = New Drawing.Point((frm.ClientSize.Width - TableLayoutPanel1.Width) \ 2, frm.ClientSize.Height - TableLayoutPanel1.Height - 1)
+        ButtonPanel.Location = New Drawing.Point((frm.ClientSize.Width - ButtonPanel.Width) \ 2, frm.ClientSize.Height - ButtonPanel.Height - 1)
 
 
         ' Returns the form's DialogResult once it is closed.
@@ -106,21 +106,21 @@ Public Class ArabicMsgBox
 
         Select Case Buttons
             Case ArbicMsgBoxButtons.AbortRetryIgnore
-                TableLayoutPanel1 = frm.AbortRetryIgnore_p
+                ButtonPanel = frm.AbortRetryIgnore_p
             Case ArbicMsgBoxButtons.OkCancel
-                TableLayoutPanel1 = frm.OkCansel_P
+                ButtonPanel = frm.OkCansel_P
 
             Case ArbicMsgBoxButtons.OkOnly
-                TableLayoutPanel1 = frm.OkOnly_P
+                ButtonPanel = frm.OkOnly_P
             Case ArbicMsgBoxButtons.RetryCancel
-                TableLayoutPanel1 = frm.RetryCancel_P
+                ButtonPanel = frm.RetryCancel_P
             Case ArbicMsgBoxButtons.YesNo
-                TableLayoutPanel1 = frm.YesNo_P
+                ButtonPanel = frm.YesNo_P
             Case ArbicMsgBoxButtons.YesNoCancel
-                TableLayoutPanel1 = frm.YesNoCansel_P
+                ButtonPanel = frm.YesNoCansel_P
         End Select
 
-        frm.Width = TableLayoutPanel1.Width + 36
+        frm.Width = ButtonPanel.Width + 36
 
 
         Dim oldFont = frm.Label1.Font
@@ -129,19 +129,19 @@ Public Class ArabicMsgBox
 
         frm.Label1.Text = Text
         frm.Text = Title
-        TableLayoutPanel1.Show()
+        ButtonPanel.Show()
 
         ' The bitmap is scaled to the box's current size instead of resizing the box.
         frm.PictureBox1.SizeMode = Windows.Forms.PictureBoxSizeMode.StretchImage
 
         frm.PictureBox1.Image = Icon
-        If frm.Label1.PreferredWidth + 96 > TableLayoutPanel1.Width + 36 Then
+        If frm.Label1.PreferredWidth + 96 > ButtonPanel.Width + 36 Then
 
             frm.Width = frm.Label1.PreferredWidth + 96
 
         End If
         frm.Height = frm.Label1.PreferredHeight + 110
-        TableLayoutPanel1.Location = New Drawing.Point((frm.ClientSize.Width - TableLayoutPanel1.Width) \ 2, frm.ClientSize.Height - TableLayoutPanel1.Height - 1)
+        ButtonPanel.Location = New Drawing.Point((frm.ClientSize.Width - ButtonPanel.Width) \ 2, frm.ClientSize.Height - ButtonPanel.Height - 1)
 
 
         Return frm.ShowDialog()
